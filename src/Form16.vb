@@ -1,0 +1,6 @@
+''' <summary>
+''' No code here; the name list loads from the wata.Text resource.
+''' </summary>
+Public Class Form16
+
+End Class

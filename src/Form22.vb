@@ -1,0 +1,6 @@
+''' <summary>
+''' All layout lives in the designer part; the lesson text is the wata.Text resource.
+''' </summary>
+Public Class Form22
+
+End Class

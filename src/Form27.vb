@@ -1,0 +1,6 @@
+''' <summary>
+''' The Fixed3D border stops users resizing the window by dragging.
+''' </summary>
+Public Class Form27
+
+End Class

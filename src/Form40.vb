@@ -1,0 +1,6 @@
+''' <summary>
+''' Designer half sets title and text; renaming needs matching resources.
+''' </summary>
+Public Class Form40
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' All layout is in the designer part; names load from resource "wata.Text".
+''' </summary>
+Public Class Form45
+
+End Class
