@@ -58,6 +58,16 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub KeyboardItemOpensAFixedKeyboardWindow()
+        Forms.Form1.ToolStripMenuItem49.PerformClick()
+        Dim keyboard = Forms.Form49
+        Assert.True(keyboard.Visible)
+        Assert.Equal(FormBorderStyle.Fixed3D, keyboard.FormBorderStyle)
+        Assert.False(keyboard.MaximizeBox)
+        keyboard.Close()
+    End Sub
+
+    <Fact>
     Public Sub PaletteSquaresColourTheMainTextAndOkKeepsTheLast()
         Dim palette = Forms.Form50
         palette.Show()
