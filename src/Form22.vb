@@ -1,5 +1,5 @@
 ''' <summary>
-''' All layout lives in the designer part; the lesson text is the wata.Text resource.
+''' All layout lives in the designer part; the name list is the wata.Text resource.
 ''' </summary>
 Public Class Form22
 

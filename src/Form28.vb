@@ -1,5 +1,5 @@
 ''' <summary>
-''' Renaming wata changes the resource key its lesson text loads from.
+''' Renaming wata changes the resource key its name list loads from.
 ''' </summary>
 Public Class Form28
 
